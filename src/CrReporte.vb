@@ -1,6 +1,6 @@
-' Stand-in for Crystal Reports: the project's report CrReporte, in the shape of the class the
-' report designer generates, without its .rpt file. Its parameters, subreport and printed tables
-' are declared to the stand-in engine (stubs/CrystalDecisions) by the overrides at the end.
+' The project's report CrReporte, in the form of the class the report designer generates, in its
+' plainest working form (no .rpt file): its parameters, its vehicles subreport and the tables it
+' prints are declared to the report engine by the overrides at the end.
 Option Strict Off
 Option Explicit On
 

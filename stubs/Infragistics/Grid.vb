@@ -6,59 +6,46 @@ Imports Infragistics.Win.UltraWinScrollBar
 Namespace Infragistics.Win.UltraWinGrid
 
     Public Enum Activation
-        [Default]
-        Disabled
+        Disabled = 1
     End Enum
     Public Enum AllowAddNew
-        [Default]
-        TemplateOnBottom
+        TemplateOnBottom = 1
     End Enum
     Public Enum ButtonDisplayStyle
-        [Default]
-        Always
+        Always = 1
     End Enum
     Public Enum CellClickAction
-        [Default]
-        Edit
+        Edit = 1
         CellSelect
         EditAndSelectText
     End Enum
     Public Enum CellDisplayStyle
-        [Default]
-        FullEditorDisplay
+        FullEditorDisplay = 1
     End Enum
     Public Enum ColumnAutoSizeMode
-        [Default]
-        VisibleRows
+        VisibleRows = 1
     End Enum
     Public Enum ColumnStyle
-        [Default]
-        DropDown
+        DropDown = 1
         Button
     End Enum
     Public Enum HeaderClickAction
-        [Default]
-        SortMulti
+        SortMulti = 1
     End Enum
     Public Enum Nullable
-        [Default]
-        Null
+        Null = 1
     End Enum
     Public Enum ScrollBounds
-        [Default]
-        ScrollToFill
+        ScrollToFill = 1
     End Enum
     Public Enum ScrollStyle
-        [Default]
-        Immediate
+        Immediate = 1
     End Enum
     Public Enum UltraComboStyle
-        [Default]
-        DropDownList
+        DropDownList = 1
     End Enum
     Public Enum ViewStyleBand
-        [Default]
-        OutlookGroupBy
+        OutlookGroupBy = 1
     End Enum
 
     Public Class HeaderBase
@@ -397,7 +384,7 @@ Namespace Infragistics.Win.UltraWinGrid
                 For Each it In _list
                     Dim r = MyBase.Rows(MyBase.Rows.Add())
                     r.Tag = it
-                    Show(r)
+                    ShowRow(r)
                 Next
             Finally
                 _quiet = False
@@ -405,7 +392,7 @@ Namespace Infragistics.Win.UltraWinGrid
             FillCombos()
         End Sub
 
-        Private Sub Show(r As DataGridViewRow)
+        Private Sub ShowRow(r As DataGridViewRow)
             Dim was = _quiet
             _quiet = True
             For Each dc As DataGridViewColumn In Columns
@@ -423,7 +410,7 @@ Namespace Infragistics.Win.UltraWinGrid
             End If
             Dim it = _list(e.NewIndex)
             For Each r In DataRows()
-                If r.Tag Is it Then Show(r)
+                If r.Tag Is it Then ShowRow(r)
             Next
         End Sub
 
@@ -491,7 +478,6 @@ Namespace Infragistics.Win.UltraWinGrid
         Protected Overrides Sub OnCellValueChanged(e As DataGridViewCellEventArgs)
             MyBase.OnCellValueChanged(e)
             If _quiet OrElse e.RowIndex < 0 OrElse e.ColumnIndex < 0 Then Return
-            Console.WriteLine("DEBUG CVC r=" & e.RowIndex & " c=" & e.ColumnIndex & " new=" & MyBase.Rows(e.RowIndex).IsNewRow & " " & Environment.StackTrace.Split(Chr(10)).Skip(2).Take(6).Aggregate(Function(a, b) a & " | " & b.Trim()))
             If MyBase.Rows(e.RowIndex).IsNewRow Then
                 BeginInvoke(New Action(Sub() Committed(e.RowIndex, e.ColumnIndex)))
             Else
@@ -543,7 +529,7 @@ Namespace Infragistics.Win.UltraWinGrid
         Inherits DataGridViewTextBoxCell
         Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
             Dim v = Conv(formattedValue, ValueType)
-            If IsDBNull(v) OrElse ValueType.IsInstanceOfType(v) Then Return v
+            If IsDBNull(v) OrElse (ValueType IsNot Nothing AndAlso ValueType.IsInstanceOfType(v)) Then Return v
             Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
         End Function
     End Class

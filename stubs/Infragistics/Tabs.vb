@@ -5,20 +5,17 @@ Imports Infragistics.Win.UltraWinTabs
 
 Namespace Infragistics.Win.UltraWinTabs
     Public Enum TabOrientation
-        [Default]
-        LeftTop
+        LeftTop = 1
     End Enum
     Public Enum TextOrientation
-        [Default]
-        Horizontal
+        Horizontal = 1
     End Enum
 End Namespace
 
 Namespace Infragistics.Win.UltraWinTabControl
 
     Public Enum ViewStyle
-        [Default]
-        VisualStudio
+        VisualStudio = 1
     End Enum
 
     ''' <summary>A tab: its caption and the page it shows.</summary>

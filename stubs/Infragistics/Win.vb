@@ -5,9 +5,9 @@ Imports System.ComponentModel
 
 Namespace Infragistics.Win
 
+    ' Enums list the members this project names; 0 stands for "not set".
     Public Enum DefaultableBoolean
-        [Default]
-        [True]
+        [True] = 1
         [False]
     End Enum
     Public Enum EmbeddableElementDisplayStyle
@@ -15,48 +15,40 @@ Namespace Infragistics.Win
         FlatBorder
     End Enum
     Public Enum Alpha
-        [Default]
-        Transparent
+        Transparent = 1
         UseAlphaLevel
         Opaque
     End Enum
     Public Enum UIElementBorderStyle
-        [Default]
-        None
+        None = 1
         Solid
         Dotted
     End Enum
     Public Enum GradientStyle
-        [Default]
-        None
+        None = 1
         Vertical
         Horizontal
     End Enum
     Public Enum GradientAlignment
-        [Default]
-        Element
+        Element = 1
     End Enum
     Public Enum ImageBackgroundStyle
-        [Default]
-        Stretched
+        Stretched = 1
         Centered
     End Enum
     Public Enum TextTrimming
-        [Default]
-        EllipsisCharacter
+        EllipsisCharacter = 1
     End Enum
     Public Enum UIElementButtonStyle
-        [Default]
-        FlatBorderless
+        FlatBorderless = 1
         WindowsXPCommandButton
     End Enum
     Public Enum HeaderStyle
-        [Default]
-        WindowsXPCommand
+        WindowsXPCommand = 1
         WindowsVista
     End Enum
     Public Enum DropDownStyle
-        DropDown
+        DropDown = 1
     End Enum
 
     ''' <summary>Margins of a stretched background image; purely visual, so nothing is kept.</summary>
@@ -107,7 +99,7 @@ Namespace Infragistics.Win
     Friend Module Values
         ''' <summary>Equal values: numbers compare by value (Decimal 1 = "1" = 1.0), others as text.</summary>
         Function Same(a As Object, b As Object) As Boolean
-            If a Is Nothing OrElse b Is Nothing OrElse IsDBNull(a) OrElse IsDBNull(b) Then Return (a Is Nothing OrElse IsDBNull(a)) = (b Is Nothing OrElse IsDBNull(b))
+            If a Is Nothing OrElse b Is Nothing Then Return a Is b
             If IsNumeric(a) AndAlso IsNumeric(b) Then Return CDec(a) = CDec(b)
             Return a.Equals(b) OrElse a.ToString() = b.ToString()
         End Function

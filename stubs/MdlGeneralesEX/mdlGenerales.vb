@@ -94,8 +94,8 @@ Public Module mdlGenerales
     End Sub
 
     Public Sub limpiarMensajeroDeError(ByVal control As Control, ByVal errorProvider As ErrorProvider)
-        For Each c As Control In control.Controls
-            errorProvider.SetError(c, "")
+        For Each c As Control In control.Controls.Cast(Of Control)().ToList()
+            If Not TypeOf c Is TabPage Then errorProvider.SetError(c, "")
             limpiarMensajeroDeError(c, errorProvider)
         Next
     End Sub
@@ -143,17 +143,17 @@ Public Module mdlGenerales
             Case Else
                 Return Nothing
         End Select
-        Dim fila As DataGridViewRow = MostrarTabla("Búsqueda en catálogo", tabla, True)
+        Dim fila As DataRow = MostrarTabla("Búsqueda en catálogo", tabla, True)
         If fila Is Nothing Then Return Nothing
         Dim resultado As New Collection
-        For Each celda As DataGridViewCell In fila.Cells
-            resultado.Add(CStr(celda.Value))
+        For Each valor As Object In fila.ItemArray
+            resultado.Add(CStr(valor))
         Next
         Return resultado
     End Function
 
     ''' <summary>Shows tabla in a modal dialog; with elegir, the row accepted by the user.</summary>
-    Private Function MostrarTabla(ByVal titulo As String, ByVal tabla As DataTable, Optional ByVal elegir As Boolean = False) As DataGridViewRow
+    Private Function MostrarTabla(ByVal titulo As String, ByVal tabla As DataTable, Optional ByVal elegir As Boolean = False) As DataRow
         Using dialogo As New Form, rejilla As New DataGridView, aceptar As New Button
             dialogo.Text = titulo
             dialogo.Size = New Size(560, 320)
@@ -171,7 +171,9 @@ Public Module mdlGenerales
             dialogo.Controls.Add(rejilla)
             dialogo.Controls.Add(aceptar)
             dialogo.AcceptButton = aceptar
-            If dialogo.ShowDialog() = DialogResult.OK AndAlso elegir Then Return rejilla.CurrentRow
+            If dialogo.ShowDialog() = DialogResult.OK AndAlso elegir AndAlso rejilla.CurrentRow IsNot Nothing Then
+                Return CType(rejilla.CurrentRow.DataBoundItem, DataRowView).Row
+            End If
             Return Nothing
         End Using
     End Function
