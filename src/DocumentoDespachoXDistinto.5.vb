@@ -336,7 +336,8 @@ Partial Public Class DocumentoDespachoXDistinto
             ' The column is matched by its header caption, not its key, so renaming the caption
             ' turns this check off.
             If CType(e.Cell.Column.Header, Infragistics.Win.UltraWinGrid.HeaderBase).Caption.Equals("Viaje") Then
-                If Not e.Cell.Value Is Nothing Then
+                ' A cleared voyage cell holds DBNull, which is not compared with 0 either.
+                If Not e.Cell.Value Is Nothing AndAlso Not IsDBNull(e.Cell.Value) Then
                     ' Setting Viaje to 0 below raises AfterCellUpdate again, but 0 fails this
                     ' test, so the handler does not recurse.
                     If e.Cell.Value > 0 Then
