@@ -45,6 +45,7 @@ Public Class BarraSuperior
 
     Public Sub New()
         MyBase.New(New ToolStripItem() {})
+        Font = New Font("Microsoft Sans Serif", 8.25!)
     End Sub
 
     Private Function Boton(ByVal texto As String, ByVal accion As Action) As ToolStripButton
