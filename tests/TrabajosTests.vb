@@ -114,10 +114,17 @@ Public Class TrabajosTests
     <Fact>
     Public Sub CopiarHaceUnDocumentoNuevoQueSeGuardaConSuPropioCodigo()
         Using a As New Ayudante
-            Dim f = a.Abrir(enumAccionesDeDocumento.ninguno, a.Crear(), 2)
-            Ctl(Of Control)(f, "txtReferenciaAduana").Text = "REF-ADUANA"
-            f.BarraSuperior1.tlbarBtnCopiar.PerformClick()
+            Dim nid = a.Crear()
+            a.Usuario("rsoto")
+            Dim aduana = a.Abrir(enumAccionesDeDocumento.ninguno, nid, 2, 4)
+            Ctl(Of Control)(aduana, "txtReferenciaAduana").Text = "REF-ADUANA"
+            aduana.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            a.Usuario("jperez")
+            a.Abrir(enumAccionesDeDocumento.aprobar, nid, 2)
+            Dim f = a.Abrir(enumAccionesDeDocumento.copiar, nid, 3)
+            Assert.Equal("REF-ADUANA", a.Abrir(enumAccionesDeDocumento.ninguno, nid, 3).gobjEJBDocumento.documentoAduanaMultiple(0).referenciaAduana)
             Assert.Equal(101, CInt(f.gEstadoDocumentoActual))
+            Assert.Equal(Infragistics.Win.DefaultableBoolean.True, Rejilla(f).DisplayLayout.Override.AllowUpdate)
             Assert.Equal("En Elaboración", Ctl(Of Control)(f, "txtCodigo").Text)
             Assert.Equal(Date.Today, CDate(Ctl(Of UltraDateTimeEditor)(f, "fechaInicio").Value).Date)
             Assert.Equal("", Ctl(Of Control)(f, "txtReferenciaAduana").Text)
@@ -141,6 +148,7 @@ Public Class TrabajosTests
             Assert.Contains("regla: 2.1.1", texto)
             Assert.Contains("ExpedienteFirma: Firmado por Juan Pérez López", texto)
             Assert.Contains("Mercancia: MERCANCIA 2", texto)
+            Assert.Contains("nombreUM: KILOGRAMOS", texto)
             Assert.Equal(1, ContarImagenes(impresion))
         End Using
     End Sub

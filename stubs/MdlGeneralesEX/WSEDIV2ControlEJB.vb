@@ -2,6 +2,7 @@
 ' itself): the server's work is done in process and its data is kept in an XML file next to the
 ' binaries (ArchivoDeDatos), so that a document saved in one run opens in the next.
 Imports System.IO
+Imports System.Xml.Linq
 Imports System.Xml.Serialization
 
 Namespace WSEDIV2ControlEJB
@@ -237,9 +238,18 @@ Namespace WSEDIV2ControlEJB
                 For Each despacho As ClsAduanaMultipleDespacho In documento.documentoAduanaMultiple(0).aduanaMultipleDespacho
                     Dim buque As WSEDIV2Catalogos.Programados() = New WSEDIV2Catalogos.WSEDIV2CatalogosService().buquesProgramadosPorBuque(despacho.nidviaje, "V")
                     despacho.nombre_de_buque = If(buque Is Nothing, "", buque(0).nombuque)
+                    despacho.tipo_de_Embalaje = NombreDeUnidad(despacho.nidembalaje)
                 Next
             End If
             Return documento
+        End Function
+
+        ''' <summary>The unit's name, from the units catalog that ships next to the binaries.</summary>
+        Private Shared Function NombreDeUnidad(ByVal nid As String) As String
+            Dim ns As XNamespace = "http://tempuri.org/DS_Auxiliar.xsd"
+            Dim unidad As XElement = XDocument.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "catalogos", "tipo_unidades.xml")).Root _
+                .Elements(ns + "TIPO_UNIDADES").FirstOrDefault(Function(u) u.Element(ns + "NID").Value = nid)
+            Return If(unidad Is Nothing, "", unidad.Element(ns + "DESCRIPCION").Value)
         End Function
 
         Public Function UsuarioAsignado(ByVal nid As String) As Integer

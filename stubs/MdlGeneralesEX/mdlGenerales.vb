@@ -82,13 +82,19 @@ Public Module mdlGenerales
         Next
     End Sub
 
-    ''' <summary>Enables or disables every control inside control; the toolbar stays usable.</summary>
+    ''' <summary>
+    ''' Enables or disables every control inside control, and lets the grids be edited again when
+    ''' enabling; the toolbar stays usable.
+    ''' </summary>
     Public Sub habilitaDeshabilitaControles(ByVal control As Control, ByVal habilitar As Boolean)
         For Each c As Control In control.Controls
             If EsContenedor(c) Then
                 habilitaDeshabilitaControles(c, habilitar)
             ElseIf Not TypeOf c Is ToolStrip Then
                 c.Enabled = habilitar
+                If habilitar AndAlso TypeOf c Is Infragistics.Win.UltraWinGrid.UltraGrid Then
+                    CType(c, Infragistics.Win.UltraWinGrid.UltraGrid).DisplayLayout.Override.AllowUpdate = Infragistics.Win.DefaultableBoolean.True
+                End If
             End If
         Next
     End Sub
