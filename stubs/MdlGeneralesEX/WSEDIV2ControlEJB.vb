@@ -235,21 +235,17 @@ Namespace WSEDIV2ControlEJB
             documento.usuario_Solicitante = Usuarios.Usuario(documento.nidusuario)
             documento.empresa_Solicitante.razon_Social = Usuarios.RazonSocial(documento.nidempresa)
             If documento.documentoAduanaMultiple IsNot Nothing Then
+                Dim ns As XNamespace = "http://tempuri.org/DS_Auxiliar.xsd"
+                Dim unidades As List(Of XElement) = XDocument.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "catalogos", "tipo_unidades.xml")).Root.Elements(ns + "TIPO_UNIDADES").ToList()
                 For Each despacho As ClsAduanaMultipleDespacho In documento.documentoAduanaMultiple(0).aduanaMultipleDespacho
-                    Dim buque As WSEDIV2Catalogos.Programados() = New WSEDIV2Catalogos.WSEDIV2CatalogosService().buquesProgramadosPorBuque(despacho.nidviaje, "V")
+                    Dim buque As WSEDIV2Catalogos.Programados() = WS_WSEDIV2Catalogos.buquesProgramadosPorBuque(despacho.nidviaje, "V")
                     despacho.nombre_de_buque = If(buque Is Nothing, "", buque(0).nombuque)
-                    despacho.tipo_de_Embalaje = NombreDeUnidad(despacho.nidembalaje)
+                    ' The unit's name, from the units catalog that ships next to the binaries.
+                    Dim unidad As XElement = unidades.FirstOrDefault(Function(u) u.Element(ns + "NID").Value = despacho.nidembalaje)
+                    despacho.tipo_de_Embalaje = If(unidad Is Nothing, "", unidad.Element(ns + "DESCRIPCION").Value)
                 Next
             End If
             Return documento
-        End Function
-
-        ''' <summary>The unit's name, from the units catalog that ships next to the binaries.</summary>
-        Private Shared Function NombreDeUnidad(ByVal nid As String) As String
-            Dim ns As XNamespace = "http://tempuri.org/DS_Auxiliar.xsd"
-            Dim unidad As XElement = XDocument.Load(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "catalogos", "tipo_unidades.xml")).Root _
-                .Elements(ns + "TIPO_UNIDADES").FirstOrDefault(Function(u) u.Element(ns + "NID").Value = nid)
-            Return If(unidad Is Nothing, "", unidad.Element(ns + "DESCRIPCION").Value)
         End Function
 
         Public Function UsuarioAsignado(ByVal nid As String) As Integer
