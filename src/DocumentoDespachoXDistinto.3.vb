@@ -55,6 +55,7 @@ Partial Public Class DocumentoDespachoXDistinto
                 End Try
             End With
         Catch problemas As Exception
+            MsgBox(problemas.Message)
         End Try
     End Sub
     'limpiar los din 4 bloques del sistema para dejar en estado inicial

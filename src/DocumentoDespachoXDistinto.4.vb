@@ -301,7 +301,7 @@ Partial Public Class DocumentoDespachoXDistinto
 
         Dim result As Boolean = True
 
-        If gobjEJBDocumento.nid <> "" And gobjEJBDocumento.nid = "" Then
+        If gobjEJBDocumento.nid = "" Then
             result = False
         End If
 

@@ -38,7 +38,7 @@ Partial Public Class DocumentoDespachoXDistinto
                 gobjEJBDocumento.documentoAduanaMultiple(0).tipomovimiento = cmbTipoMovimiento.Value
                 gobjEJBDocumento.documentoAduanaMultiple(0).regla_para_despacho = cmbReglas.Text
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = 0
+                gobjEJBDocumento.documentoAduanaMultiple(0).niddocumentoEntrada = Val(txtNidDocEntrada.Text)
                 gobjEJBDocumento.documentoAduanaMultiple(0).nidtiporegladespacho = cmbReglas.Value
 
                 ' When Cuantos is 0 this declares an array of length zero (upper bound -1), so an
@@ -386,8 +386,8 @@ Partial Public Class DocumentoDespachoXDistinto
     End Sub
 
     Private Sub fechaInicio_AfterCloseUp(sender As Object, e As EventArgs) Handles fechaInicio.AfterCloseUp
-        ' The end date may not precede the start. MinDate is only refreshed when the dropdown
-        ' closes, not when the start is typed.
+        ' The end date may not precede the start. MinDate is only raised when the dropdown
+        ' closes; ValueChanged lowers it when the start moves earlier.
         fechaFin.MinDate = fechaInicio.Value
         fechaFin.Value = fechaInicio.Value
     End Sub
@@ -414,9 +414,10 @@ Partial Public Class DocumentoDespachoXDistinto
 
     ''' <summary>
     ''' Every change of the start date overwrites the end date, so the end must be chosen after the
-    ''' start.
+    ''' start. A start earlier than the end's lower bound lowers it first.
     ''' </summary>
     Private Sub fechaInicio_ValueChanged(sender As Object, e As EventArgs) Handles fechaInicio.ValueChanged
+        If fechaFin.MinDate > fechaInicio.Value Then fechaFin.MinDate = fechaInicio.Value
         fechaFin.Value = fechaInicio.Value
     End Sub
 End Class

@@ -230,6 +230,8 @@ Public Class TrabajosTests
             Disparar(inicio, "OnDropDown", EventArgs.Empty)
             Disparar(inicio, "OnCloseUp", EventArgs.Empty)
             Assert.Equal(Date.Today.AddDays(5), fin.MinDate)
+            inicio.Value = Date.Today.AddDays(2)
+            Assert.Equal(Date.Today.AddDays(2), CDate(fin.Value))
         End Using
     End Sub
 
@@ -314,6 +316,7 @@ Public Class TrabajosTests
         Using a As New Ayudante
             Dim nid = a.Crear()
             Dim f = a.Abrir(enumAccionesDeDocumento.nuevo)
+            Llenar(f, 1)
             a.Responder = Function(d)
                               d.DialogResult = DialogResult.OK
                               Return True
@@ -328,6 +331,9 @@ Public Class TrabajosTests
             Assert.NotSame(f, consulta)
             Assert.Equal("API-" & Hoy & "-0001", Ctl(Of Control)(consulta, "txtCodigo").Text)
             Assert.False(Ctl(Of Control)(consulta, "txtDescripcion").Enabled)
+            f.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            Dim almacen = System.Xml.Linq.XDocument.Load(WSEDIV2ControlEJB.WSEDIV2ControlEJBService.ArchivoDeDatos)
+            Assert.Equal(CStr(nid), almacen.Descendants("niddocumentoEntrada").Last().Value)
         End Using
     End Sub
 

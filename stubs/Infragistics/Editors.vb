@@ -62,7 +62,7 @@ Namespace Infragistics.Win.UltraWinEditors
     ''' A date picker. Value takes a Date or a date text and reads back a Date. MinDate and MaxDate are
     ''' kept here, not in the base picker (Mono's picker throws when its calendar picks a date out of
     ''' range): a new bound moves the value into the range, a date picked outside it is brought back,
-    ''' and a value set from code outside the range widens it.
+    ''' and a value set from code outside the range is refused, as the control's DateTime is.
     ''' </summary>
     Public Class UltraDateTimeEditor
         Inherits DateTimePicker
@@ -82,8 +82,7 @@ Namespace Infragistics.Win.UltraWinEditors
             Set(v As Object)
                 If v Is Nothing OrElse IsDBNull(v) OrElse v.ToString().Trim() = "" Then Return
                 Dim d As Date = CDate(v)
-                If d < _min Then _min = d
-                If d > _max Then _max = d
+                If d < _min OrElse d > _max Then Throw New ArgumentOutOfRangeException("Value", d, "Fuera del rango de MinDate y MaxDate")
                 MyBase.Value = d
             End Set
         End Property
