@@ -383,7 +383,6 @@ Partial Public Class DocumentoDespachoXDistinto
         Try
             Dim objFormaDeImpresion As MdlGeneralesEX.FormaDeImpresion = New MdlGeneralesEX.FormaDeImpresion
             Dim crNuevoReporte As CrReporte = New CrReporte
-            Dim DS_ReportePaseSalida As New AduanaDespachoXDistinto.DS_Auxiliar
 
             crNuevoReporte.PrintOptions.PaperSize = PaperSize.PaperLetter
             crNuevoReporte.PrintOptions.PaperOrientation = PaperOrientation.Portrait

@@ -46,7 +46,6 @@ Partial Public Class DocumentoDespachoXDistinto
                 Dim clsAduanaVeh(UcVehiculos1.Cuantos - 1) As WSEDIV2ControlEJB.ClsAduanaMultipleVehiculos
                 gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVehiculos = clsAduanaVeh
                 If UcVehiculos1.Cuantos > 0 Then
-                    i = 0
                     For i = 0 To UcVehiculos1.Cuantos - 1
                         gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVehiculos(i) = New WSEDIV2ControlEJB.ClsAduanaMultipleVehiculos
                         gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleVehiculos(i).placa_de_Vehiculo = UcVehiculos1.Placa(i)
@@ -81,7 +80,6 @@ Partial Public Class DocumentoDespachoXDistinto
                     gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(j).lugar_de_Despacho = gridDetalle.Rows(j).Cells("LugarDespacho").Value.ToString
                     gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(j).numeroserie = gridDetalle.Rows(j).Cells("Noserie").Value.ToString
                     gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(j).nidtipodespacho = "1"
-                    Format(dtpFechaDeCreacion.Value, "yyyy-MM-dd HH:mm:ss")
                 Next j
 
                 ' Status and code are shown before the web-service call, so they stay on screen
@@ -110,7 +108,6 @@ Partial Public Class DocumentoDespachoXDistinto
 
                 'ALMACENAR LOS ARCHIVOS RELACIONADOS CON EL DOCUMENTO
                 If UcArchivos1.Cuantos > 0 Then
-                    i = 0
                     For i = 0 To UcArchivos1.Cuantos - 1
                         almacenarArchivo(UcArchivos1.Descripcion(i), "N", UcArchivos1.Descripcion(i))
                     Next i
@@ -161,16 +158,13 @@ Partial Public Class DocumentoDespachoXDistinto
     ''' message box and the fields already set are kept.
     ''' </summary>
     Public Sub obtenerDocumento(ByVal nid As Integer)
-        Dim objBitacoroEstados As New WSEDIV2ControlEJB.ClsValidaUsuario
         Dim ClsCifrado As New WSEDIV2ControlEJB.ClsCifrado
 
         Try
             ClsCifrado.PCifrado = Encriptado(PAR_ControlMensajes.CifradoDocumentoPlaneacion, nid)
-            Dim objWSEDI As New WSEDIV2ControlEJB.AduanaMultipleDocumento
             PAR_ClsValidaUsuario.nidempresa = PAR_ValidaUsuario.nidempresa
             PAR_ClsValidaUsuario.nidusuario = PAR_ValidaUsuario.nidusuario
             gobjEJBDocumento = WS_WSEDIV2ControlEJB.DocumentoConsulta(nid, PAR_ClsValidaUsuario, ClsCifrado)
-            Dim rowMovi As DS_Auxiliar.RelacionDespachoRow
             ' This assumes the document has at least one documentoAduanaMultiple entry; otherwise
             ' the index error is reported by the Catch.
             fechaInicio.Value = gobjEJBDocumento.documentoAduanaMultiple(0).finicioOperacion
@@ -205,8 +199,8 @@ Partial Public Class DocumentoDespachoXDistinto
                 ' Nothing field throws here, which ends the load before vehicles and files are
                 ' filled.
                 Me.DS_Auxiliar1.RelacionDespacho.AddRelacionDespachoRow(
-                                                    gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).descripcion.ToString.ToString,
-                                                    gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).cantidad.ToString.ToString,
+                                                    gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).descripcion.ToString,
+                                                    gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).cantidad.ToString,
                                                      gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).nidembalaje.ToString,
                                                       gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).dimensiones.ToString,
                                                     gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(iDespachos).nidviaje.ToString,
@@ -285,10 +279,10 @@ Partial Public Class DocumentoDespachoXDistinto
         End If
     End Sub
 
-    Private Sub documentoComputo_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+    Private Sub DocumentoDespachoXDistinto_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
         ' The call is late-bound, so the method is resolved only at run time when the form closes.
-        If obj IsNot Nothing Then
-            obj.Ejecutarconsulta()
+        If objParent IsNot Nothing Then
+            objParent.Ejecutarconsulta()
         End If
     End Sub
 
@@ -335,7 +329,7 @@ Partial Public Class DocumentoDespachoXDistinto
         If gridDetalle.DisplayLayout.Override.AllowUpdate <> Infragistics.Win.DefaultableBoolean.False Then
             ' The column is matched by its header caption, not its key, so renaming the caption
             ' turns this check off.
-            If CType(e.Cell.Column.Header, Infragistics.Win.UltraWinGrid.HeaderBase).Caption.Equals("Viaje") Then
+            If e.Cell.Column.Header.Caption.Equals("Viaje") Then
                 ' A cleared voyage cell holds DBNull, which is not compared with 0 either.
                 If Not e.Cell.Value Is Nothing AndAlso Not IsDBNull(e.Cell.Value) Then
                     ' Setting Viaje to 0 below raises AfterCellUpdate again, but 0 fails this
@@ -403,7 +397,6 @@ Partial Public Class DocumentoDespachoXDistinto
     ''' </summary>
     Private Sub txtCodigoDocumentoEntrada_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles txtCodigoDocumentoEntrada.MouseDoubleClick
         If txtCodigoDocumentoEntrada.Text.Trim.Length > 0 Then
-            Dim objClDoc As New clDocumento1
             Dim frmDespacho As New DocumentoDespachoXDistinto
             frmDespacho.MdiParent = FPrincipal
             frmDespacho.Init(mdlGenerales.enumEstadoDeDocumento.edoConsulta, mdlGenerales.enumTipoDocumento.tdCargaAutorizada, mdlGenerales.enumRolesUsuario.Cliente, txtNidDocEntrada.Text, Nothing, mdlGenerales.enumAccionesDeDocumento.accNinguna)

@@ -24,7 +24,7 @@ Partial Public Class DocumentoDespachoXDistinto
         PAR_ControlMensajes = PAR_ControlMensajes.ActualizaControlMensajes
 
         ' The parent is stored both here and in gobjParent.
-        obj = pParent
+        objParent = pParent
 
         Me.Text = "Documento despacho por lugar distinto"
 

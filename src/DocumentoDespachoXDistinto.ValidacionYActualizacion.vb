@@ -62,7 +62,7 @@ Partial Public Class DocumentoDespachoXDistinto
             ' Vessel data is all-or-nothing. Once any of voyage, vessel name, registration or
             ' arrival date holds text, all four are required.
             If (Me.gridDetalle.Rows(i).Cells("Viaje").Value.ToString().Trim().Length() > 0 _
-                Or Me.gridDetalle.Rows(i).Cells("NombreBuque").Value.ToString().Trim().Length() _
+                Or Me.gridDetalle.Rows(i).Cells("NombreBuque").Value.ToString().Trim().Length() > 0 _
                 Or Me.gridDetalle.Rows(i).Cells("RegistroBuque").Value.ToString().Trim().Length() > 0 _
                 Or Me.gridDetalle.Rows(i).Cells("FechaArribo").Value.ToString().Trim().Length() > 0) Then
 
@@ -153,9 +153,6 @@ Partial Public Class DocumentoDespachoXDistinto
 
         ''Inicio de bloque de actualizacion
         Try
-            gobjEJBDocumento.nid = gobjEJBDocumento.nid
-            gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
-
             gobjEJBDocumento.documentoAduanaMultiple(0).niddocumento = gobjEJBDocumento.nid
             ' This value is fixed here and is not taken from the form.
             gobjEJBDocumento.documentoAduanaMultiple(0).nidempresadestino = 9

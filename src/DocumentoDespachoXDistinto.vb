@@ -63,7 +63,7 @@ Partial Public Class DocumentoDespachoXDistinto
     Friend WithEvents Reglas As Infragistics.Win.Misc.UltraLabel
     Friend WithEvents cmbReglas As Infragistics.Win.UltraWinEditors.UltraComboEditor
 
-    Private obj As Object = New Object
+    Private objParent As Object = New Object
 
     ''' <summary>
     ''' InitializeComponent must run before anything touches these controls. Until it runs, every

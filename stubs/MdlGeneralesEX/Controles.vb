@@ -1,6 +1,6 @@
 ' Stand-in for the user controls, the print form and the small classes of the shared framework
 ' library MdlGeneralesEX: ucArchivos (attachments), ucVehiculos (vehicles), FormaDeImpresion,
-' clControlMensajes and clDocumento1.
+' and clControlMensajes.
 Imports System.IO
 
 ''' <summary>The encoding keys and the answer that means yes, from the service.</summary>
@@ -16,9 +16,6 @@ Public Class clControlMensajes
         control.CifradoDocumentoPlaneacion = claves.CifradoDocumentoPlaneacion
         Return control
     End Function
-End Class
-
-Public Class clDocumento1
 End Class
 
 ''' <summary>The form that shows a report in its viewer.</summary>

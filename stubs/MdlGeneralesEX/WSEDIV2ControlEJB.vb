@@ -86,10 +86,6 @@ Namespace WSEDIV2ControlEJB
         Public aduanaMultipleEmpresas As ClsAduanaMultipleEmpresas()
     End Class
 
-    ''' <summary>The class that the form creates for a call of AduanaMultipleDocumento.</summary>
-    Public Class AduanaMultipleDocumento
-    End Class
-
     Public Class ClsDocumento
         Public nid As String = ""
         Public codigo_de_documento As String = ""
