@@ -143,9 +143,9 @@ Partial Public Class DocumentoDespachoXDistinto
     ''' </summary>
     Private Function actualizacionDeDocumento() As Boolean Implements MFB.actualizacionDeDocumento
         Dim result As Boolean = False
-        Dim resArchivo As String = ""
+        Dim resActualizacion As String = ""
         Dim cantidadDetalle As Integer
-        Dim intForm As Integer
+        Dim intRenglon As Integer
         Dim validaUsuario As WSEDIV2ControlEJB.ClsValidaUsuario
         Dim resPalabraClave As WSEDIV2ControlEJB.ClsCifrado
         Dim resNid As String
@@ -203,31 +203,31 @@ Partial Public Class DocumentoDespachoXDistinto
             gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho = detalle
 
             ' Array index matches grid row index, so line order follows the grid.
-            For intForm = 0 To cantidadDetalle - 1
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm) = New WSEDIV2ControlEJB.ClsAduanaMultipleDespacho
+            For intRenglon = 0 To cantidadDetalle - 1
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon) = New WSEDIV2ControlEJB.ClsAduanaMultipleDespacho
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).cantidad = Me.gridDetalle.Rows.Item(intForm).Cells("Cantidad").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).nidembalaje = Me.gridDetalle.Rows.Item(intForm).Cells("UnidadMedida").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).descripcion = Me.gridDetalle.Rows.Item(intForm).Cells("Mercancia").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).dimensiones = Me.gridDetalle.Rows.Item(intForm).Cells("Caracteristicas").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).cantidad = Me.gridDetalle.Rows.Item(intRenglon).Cells("Cantidad").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).nidembalaje = Me.gridDetalle.Rows.Item(intRenglon).Cells("UnidadMedida").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).descripcion = Me.gridDetalle.Rows.Item(intRenglon).Cells("Mercancia").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).dimensiones = Me.gridDetalle.Rows.Item(intRenglon).Cells("Caracteristicas").Value.ToString()
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).nidviaje = Me.gridDetalle.Rows.Item(intForm).Cells("Viaje").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).registrobuque = Me.gridDetalle.Rows.Item(intForm).Cells("RegistroBuque").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).fechaarribo = Format(Me.gridDetalle.Rows.Item(intForm).Cells("FechaArribo").Value, "yyyy-MM-dd HH:mm:ss")
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).nidviaje = Me.gridDetalle.Rows.Item(intRenglon).Cells("Viaje").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).registrobuque = Me.gridDetalle.Rows.Item(intRenglon).Cells("RegistroBuque").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).fechaarribo = Format(Me.gridDetalle.Rows.Item(intRenglon).Cells("FechaArribo").Value, "yyyy-MM-dd HH:mm:ss")
 
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).justificacion = Me.gridDetalle.Rows.Item(intForm).Cells("Justificacion").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).pedimento = Me.gridDetalle.Rows.Item(intForm).Cells("Pedimento").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).conocimiento = Me.gridDetalle.Rows.Item(intForm).Cells("ConocimientoMaritimo").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).nidempresa = PAR_ValidaUsuario.nidempresa
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).lugar_de_Despacho = Me.gridDetalle.Rows.Item(intForm).Cells("LugarDespacho").Value.ToString()
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).numeroserie = Me.gridDetalle.Rows.Item(intForm).Cells("Noserie").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).justificacion = Me.gridDetalle.Rows.Item(intRenglon).Cells("Justificacion").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).pedimento = Me.gridDetalle.Rows.Item(intRenglon).Cells("Pedimento").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).conocimiento = Me.gridDetalle.Rows.Item(intRenglon).Cells("ConocimientoMaritimo").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).nidempresa = PAR_ValidaUsuario.nidempresa
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).lugar_de_Despacho = Me.gridDetalle.Rows.Item(intRenglon).Cells("LugarDespacho").Value.ToString()
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).numeroserie = Me.gridDetalle.Rows.Item(intRenglon).Cells("Noserie").Value.ToString()
                 ' Every line is sent with dispatch type "1".
-                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intForm).nidtipodespacho = "1"
+                gobjEJBDocumento.documentoAduanaMultiple(0).aduanaMultipleDespacho(intRenglon).nidtipodespacho = "1"
             Next
 
             validaUsuario = New WSEDIV2ControlEJB.ClsValidaUsuario
 
-            resArchivo = ""
+            resActualizacion = ""
 
             resPalabraClave = New WSEDIV2ControlEJB.ClsCifrado
             resNid = ""
@@ -246,7 +246,7 @@ Partial Public Class DocumentoDespachoXDistinto
                         ' must be read after nid is final.
                         resPalabraClave.PCifrado = mdlGenerales.Encriptado(PAR_ControlMensajes.CifradoDocumento, resNid)
                         ' "U" asks the service for an update of the existing document.
-                        resArchivo = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "U", validaUsuario, resPalabraClave)
+                        resActualizacion = WS_WSEDIV2ControlEJB.AduanaMultipleDocumento(gobjEJBDocumento.documentoAduanaMultiple(0), "U", validaUsuario, resPalabraClave)
 
                         ' Attachments are stored only when the user's company owns the document.
                         ' Other companies update the fields without saving files.
@@ -279,7 +279,7 @@ Partial Public Class DocumentoDespachoXDistinto
 
 
             obtenerDocumento(gobjEJBDocumento.nid)
-            result = resArchivo
+            result = resActualizacion
 
         Catch ex As Exception
             ' Only failures outside the inner handlers reach here. They return False with no
