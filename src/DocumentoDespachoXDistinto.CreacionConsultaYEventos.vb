@@ -89,10 +89,7 @@ Partial Public Class DocumentoDespachoXDistinto
                 Dim ClsCifrado As New WSEDIV2ControlEJB.ClsCifrado
                 Dim pCifrado As String = ""
                 Dim pResult As String = ""
-                Dim pvalida_usuario As New WSEDIV2ControlEJB.ClsValidaUsuario
 
-                pvalida_usuario.nidusuario = PAR_ValidaUsuario.nidusuario
-                pvalida_usuario.nidempresa = PAR_ValidaUsuario.nidempresa
                 pCifrado = gobjEJBDocumento.nid.ToString
                 ' The document nid travels encrypted with the CifradoDocumento key alongside the
                 ' document.
