@@ -404,10 +404,11 @@ Partial Public Class DocumentoDespachoXDistinto
 
     ''' <summary>
     ''' Every change of the start date overwrites the end date, so the end must be chosen after the
-    ''' start. A start earlier than the end's lower bound lowers it first.
+    ''' start. A start outside the end's bounds moves that bound first.
     ''' </summary>
     Private Sub fechaInicio_ValueChanged(sender As Object, e As EventArgs) Handles fechaInicio.ValueChanged
         If fechaFin.MinDate > fechaInicio.Value Then fechaFin.MinDate = fechaInicio.Value
+        If fechaFin.MaxDate < fechaInicio.Value Then fechaFin.MaxDate = fechaInicio.Value
         fechaFin.Value = fechaInicio.Value
     End Sub
 End Class

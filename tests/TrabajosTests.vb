@@ -232,6 +232,14 @@ Public Class TrabajosTests
             Assert.Equal(Date.Today.AddDays(5), fin.MinDate)
             inicio.Value = Date.Today.AddDays(2)
             Assert.Equal(Date.Today.AddDays(2), CDate(fin.Value))
+            Dim nid = a.Crear()
+            a.Abrir(enumAccionesDeDocumento.aprobar, nid, 2)
+            Dim copia = a.Abrir(enumAccionesDeDocumento.copiar, nid, 3)
+            Ctl(Of UltraDateTimeEditor)(copia, "fechaInicio").Value = Date.Today.AddDays(16)
+            copia.BarraSuperior1.tlbarBtnGrabar.PerformClick()
+            Dim guardada = a.Abrir(enumAccionesDeDocumento.ninguno, CInt(copia.gobjEJBDocumento.nid), 2).gobjEJBDocumento.documentoAduanaMultiple(0)
+            Assert.Equal(Date.Today.AddDays(16), CDate(guardada.finicioOperacion))
+            Assert.Equal(Date.Today.AddDays(16), CDate(guardada.ffinOperacion))
         End Using
     End Sub
 
